@@ -100,8 +100,7 @@ Public Class Form1
     End Sub
     ''' <summary>
     ''' Maps the colour box to a console value. With no matching text Crosshair is not reassigned:
-    ''' it keeps the previous click's line, or stays empty on the first click. Yellow and Light Blue
-    ''' both give 3.
+    ''' it keeps the previous click's line, or stays empty on the first click.
     ''' </summary>
     Sub CrosshairColor()
         If Me.Red.Text = "Red" Then
@@ -113,7 +112,7 @@ Public Class Form1
         ElseIf Me.Red.Text = "Green" Then
             Crosshair = "cl_crosshaircolor 0"
         ElseIf Me.Red.Text = "Light Blue" Then
-            Crosshair = "cl_crosshaircolor 3"
+            Crosshair = "cl_crosshaircolor 4"
         End If
     End Sub
 
