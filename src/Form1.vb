@@ -310,9 +310,9 @@ Public Class Form1
         If totalpts > 150 Then
 
             'Settings for 150 total
-            compile = "budget_show_history 1" & vbCrLf & "budget_history_range_ms 7" & "10" & vbCrLf & "budget_history_numsamplesvisible 1" & vbCrLf & "cl_phys_props_enable 1" & vbCrLf & "cl_phys_props_max 50" & vbCrLf & "cl_ragdoll_physics_enable 0" & vbCrLf & _
-                      "cl_show_splashes 1" & "cl_smooth 0 fog_enable 0 mat_bloom 0 mat_clipz 0 mat_fastspecular 1 mat_mipmaptextures 0 fog_enable_water_fog 0 mat_specular 1 mp_decals 160 " & vbCrLf & "r_avglight 3" & vbCrLf & "r_decal_cullsize 1" & vbCrLf & "r_decals 300" & vbCrLf & "r_lod -" & vbCrLf & "r_propsmaxdist 300" & vbCrLf & "r_rainradius 0" & vbCrLf & "r_rainsplashpercentage 0" & _
-                      vbCrLf & "r_rootlod 3" & vbCrLf & "r_WaterDrawReflection 1" & vbCrLf & "rope_smooth 0" & vbCrLf & "rope_wind_dist" & vbCrLf & "500 r_3dsky 1" & vbCrLf & "r_DispUseStaticMeshes 1"
+            compile = "budget_show_history 1" & vbCrLf & "budget_history_range_ms 10" & vbCrLf & "budget_history_numsamplesvisible 1" & vbCrLf & "cl_phys_props_enable 1" & vbCrLf & "cl_phys_props_max 50" & vbCrLf & "cl_ragdoll_physics_enable 0" & vbCrLf & _
+                      "cl_show_splashes 1" & vbCrLf & "cl_smooth 0" & vbCrLf & "fog_enable 0" & vbCrLf & "mat_bloom 0" & vbCrLf & "mat_clipz 0" & vbCrLf & "mat_fastspecular 1" & vbCrLf & "mat_mipmaptextures 0" & vbCrLf & "fog_enable_water_fog 0" & vbCrLf & "mat_specular 1" & vbCrLf & "mp_decals 160" & vbCrLf & "r_avglight 3" & vbCrLf & "r_decal_cullsize 1" & vbCrLf & "r_decals 300" & vbCrLf & "r_lod -3" & vbCrLf & "r_propsmaxdist 300" & vbCrLf & "r_rainradius 0" & vbCrLf & "r_rainsplashpercentage 0" & _
+                      vbCrLf & "r_rootlod 3" & vbCrLf & "r_WaterDrawReflection 1" & vbCrLf & "rope_smooth 0" & vbCrLf & "rope_wind_dist 500" & vbCrLf & "r_3dsky 1" & vbCrLf & "r_DispUseStaticMeshes 1"
         End If
         ' Only the top hardware picks reach this tier in performance mode. 200 * 1.2 * 0.9 = 216
         ' passes, while 200 * 1.0 * 0.9 = 180 does not.
@@ -320,7 +320,7 @@ Public Class Form1
 
             'Settings for 200 total
             compile = "budget_show_history 1" & vbCrLf & "budget_history_range_ms 20" & vbCrLf & "budget_history_numsamplesvisible 1" & vbCrLf & "cl_phys_props_enable 1" & vbCrLf & "cl_phys_props_max 75" & vbCrLf & "cl_ragdoll_physics_enable 1" & vbCrLf & "cl_show_splashes 1" & vbCrLf & _
-                      "cl_smooth 0" & vbCrLf & "fog_enable 0" & vbCrLf & "mat_bloom 1" & vbCrLf & "mat_clipz 0" & vbCrLf & "mat_fastspecular 1" & vbCrLf & "mat_mipmaptextures 1" & vbCrLf & "fog_enable_water_fog 0" & vbCrLf & "mat_specular 1 mp_decals 400" & vbCrLf & "r_avglight 3" & vbCrLf & "r_decal_cullsize 0" & vbCrLf & "r_decals 1000" & vbCrLf & "r_lod -3" & vbCrLf & "r_propsmaxdist 1000" & vbCrLf & "r_rainradius 0" & vbCrLf & "r_rainsplashpercentage 0" & vbCrLf & "r_rootlod 4" & vbCrLf & "r_WaterDrawReflection 1" & vbCrLf & "rope_smooth 1" & vbCrLf & "rope_wind_dist 200" & vbCrLf & "r_3dsky 1 " & vbCrLf & "r_DispUseStaticMeshes 0"
+                      "cl_smooth 0" & vbCrLf & "fog_enable 0" & vbCrLf & "mat_bloom 1" & vbCrLf & "mat_clipz 0" & vbCrLf & "mat_fastspecular 1" & vbCrLf & "mat_mipmaptextures 1" & vbCrLf & "fog_enable_water_fog 0" & vbCrLf & "mat_specular 1" & vbCrLf & "mp_decals 400" & vbCrLf & "r_avglight 3" & vbCrLf & "r_decal_cullsize 0" & vbCrLf & "r_decals 1000" & vbCrLf & "r_lod -3" & vbCrLf & "r_propsmaxdist 1000" & vbCrLf & "r_rainradius 0" & vbCrLf & "r_rainsplashpercentage 0" & vbCrLf & "r_rootlod 4" & vbCrLf & "r_WaterDrawReflection 1" & vbCrLf & "rope_smooth 1" & vbCrLf & "rope_wind_dist 200" & vbCrLf & "r_3dsky 1 " & vbCrLf & "r_DispUseStaticMeshes 0"
         End If
 
 
@@ -337,7 +337,7 @@ Public Class Form1
         If totalpts = 0 Then
 
             compile = "rope_wind_dist 100" & vbCrLf & "rope_smooth 0" & vbCrLf & "r_WaterDrawReflection 0" & vbCrLf & "r_rootlod 1" & vbCrLf & "r_rainsplashpercentage 0" & vbCrLf & "r_rainradius 0" & vbCrLf & "r_propsmaxdist 20" & vbCrLf & "r_lod -1" & vbCrLf & "r_decals 10" & vbCrLf & "r_decal_cullsize 1" & vbCrLf & "r_avglight 1" & vbCrLf & _
-          "mp_decals 35" & vbCrLf & "fog_enable_water_fog 0" & vbCrLf & "mat_mipmaptextures 0" & vbCrLf & "mat_fastspecular 1" & vbCrLf & "mat_clipz 0" & vbCrLf & "mat_bloom " & vbCrLf & "fog_enable 0" & vbCrLf & "cl_smooth 0" & vbCrLf & "cl_show_splashes 0" & vbCrLf & "cl_ragdoll_physics_enable 0" & vbCrLf & "cl_phys_props_max 10" & vbCrLf & "cl_phys_props_enable 1" & vbCrLf & "budget_history_numsamplesvisible 0" & vbCrLf & "budget_history_range_ms 0" & vbCrLf & "budget_show_history 0" & vbCrLf & "r_DispUseStaticMeshes 0" & vbCrLf & "r_3dsky 0" & vbCrLf & "cl_c4dynamiclight 1"
+          "mp_decals 35" & vbCrLf & "fog_enable_water_fog 0" & vbCrLf & "mat_mipmaptextures 0" & vbCrLf & "mat_fastspecular 1" & vbCrLf & "mat_clipz 0" & vbCrLf & "mat_bloom 0" & vbCrLf & "fog_enable 0" & vbCrLf & "cl_smooth 0" & vbCrLf & "cl_show_splashes 0" & vbCrLf & "cl_ragdoll_physics_enable 0" & vbCrLf & "cl_phys_props_max 10" & vbCrLf & "cl_phys_props_enable 1" & vbCrLf & "budget_history_numsamplesvisible 0" & vbCrLf & "budget_history_range_ms 0" & vbCrLf & "budget_show_history 0" & vbCrLf & "r_DispUseStaticMeshes 0" & vbCrLf & "r_3dsky 0" & vbCrLf & "cl_c4dynamiclight 1"
             'Set Quality to below set
         End If
         If totalpts > 0 Then
@@ -347,7 +347,7 @@ Public Class Form1
 
         If totalpts > 50 Then
             'Settings for 50 total
-            compile = "rope_wind_dist 300 rope_smooth 0" & vbCrLf & "r_WaterDrawReflection 1" & vbCrLf & "r_rootlod 2" & vbCrLf & "r_rainsplashpercentage 0" & vbCrLf & "r_rainradius 0" & vbCrLf & "r_propsmaxdist 200" & vbCrLf & "r_lod -2" & vbCrLf & "r_decals 100" & vbCrLf & "r_decal_cullsize 1" & vbCrLf & "r_avglight 2" & vbCrLf & _
+            compile = "rope_wind_dist 300" & vbCrLf & "rope_smooth 0" & vbCrLf & "r_WaterDrawReflection 1" & vbCrLf & "r_rootlod 2" & vbCrLf & "r_rainsplashpercentage 0" & vbCrLf & "r_rainradius 0" & vbCrLf & "r_propsmaxdist 200" & vbCrLf & "r_lod -2" & vbCrLf & "r_decals 100" & vbCrLf & "r_decal_cullsize 1" & vbCrLf & "r_avglight 2" & vbCrLf & _
            "mp_decals 200" & vbCrLf & "fog_enable_water_fog 0" & vbCrLf & "mat_mipmaptextures 0" & vbCrLf & "mat_fastspecular 1" & vbCrLf & "mat_clipz 0" & vbCrLf & "mat_bloom 1" & vbCrLf & "fog_enable 0" & vbCrLf & "cl_smooth 0" & vbCrLf & "cl_show_splashes 1" & vbCrLf & "cl_ragdoll_physics_enable 1" & vbCrLf & "cl_phys_props_max 35" & vbCrLf & "cl_phys_props_enable 1" & vbCrLf & "budget_history_numsamplesvisible 1" & vbCrLf & "budget_history_range_ms 15" & vbCrLf & "budget_show_history 1" & vbCrLf & "r_DispUseStaticMeshes 0" & _
            vbCrLf & "r_3dsky 1" & vbCrLf & "cl_ragdoll_collide 1" & vbCrLf & "cl_c4dynamiclight 1"
 
@@ -356,9 +356,9 @@ Public Class Form1
         ' > 100 and keeps the > 50 settings.
         If totalpts > 100 Then
             'Settings for hundred total
-            compile = "rope_wind_dist 500 rope_smooth 1" & vbCrLf & "r_WaterDrawReflection 1" & vbCrLf & "r_rootlod 3" & vbCrLf & "r_rainsplashpercentage 20" & vbCrLf & "r_rainradius 300" & vbCrLf & "r_propsmaxdist 350" & vbCrLf & "r_lod -3" & vbCrLf & "r_decals 250" & vbCrLf & "r_decal_cullsize 0" & vbCrLf & _
+            compile = "rope_wind_dist 500" & vbCrLf & "rope_smooth 1" & vbCrLf & "r_WaterDrawReflection 1" & vbCrLf & "r_rootlod 3" & vbCrLf & "r_rainsplashpercentage 20" & vbCrLf & "r_rainradius 300" & vbCrLf & "r_propsmaxdist 350" & vbCrLf & "r_lod -3" & vbCrLf & "r_decals 250" & vbCrLf & "r_decal_cullsize 0" & vbCrLf & _
                     "r_avglight 3" & vbCrLf & "mp_decals 400" & vbCrLf & "fog_enable_water_fog 0" & vbCrLf & "mat_mipmaptextures 0" & vbCrLf & "mat_fastspecular 0" & vbCrLf & "mat_clipz 1" & vbCrLf & "mat_bloom 1" & vbCrLf & "fog_enable 0" & vbCrLf & "cl_smooth .4" & vbCrLf & "cl_show_splashes 1" & vbCrLf & "cl_ragdoll_physics_enable 1" & vbCrLf & "cl_phys_props_max 70" & vbCrLf & "cl_phys_props_enable 1" & vbCrLf & "budget_history_numsamplesvisible 1" & vbCrLf & _
-                    "budget_history_range_ms 15 budget_show_history 1" & vbCrLf & "r_DispUseStaticMeshes 0" & vbCrLf & "r_3dsky 1" & vbCrLf & "cl_c4dynamiclight 1" & vbCrLf & "cl_ragdoll_collide 1" & vbCrLf & "cl_show_bloodspray 1"
+                    "budget_history_range_ms 15" & vbCrLf & "budget_show_history 1" & vbCrLf & "r_DispUseStaticMeshes 0" & vbCrLf & "r_3dsky 1" & vbCrLf & "cl_c4dynamiclight 1" & vbCrLf & "cl_ragdoll_collide 1" & vbCrLf & "cl_show_bloodspray 1"
 
         End If
 
@@ -367,7 +367,7 @@ Public Class Form1
             compile = "rope_wind_dist 1000" & vbCrLf & "rope_smooth 1" & vbCrLf & _
                                 "r_WaterDrawReflection 1" & vbCrLf & "r_rootlod 4" & vbCrLf & "r_rainsplashpercentage 50" & vbCrLf & "r_rainradius 700" & vbCrLf & "r_propsmaxdist 600" & vbCrLf & "r_lod -4" & vbCrLf & "r_decals 700" & vbCrLf & "r_decal_cullsize 0" & vbCrLf & "r_avglight 3" & vbCrLf & _
                    "mp_decals 1000" & vbCrLf & "fog_enable_water_fog 0" & vbCrLf & "mat_mipmaptextures 1" & vbCrLf & "mat_fastspecular 0" & vbCrLf & "mat_clipz 1" & vbCrLf & "mat_bloom 1" & vbCrLf & "fog_enable 0" & vbCrLf & "cl_smooth .7" & vbCrLf & "cl_show_splashes 1" & vbCrLf & "cl_ragdoll_physics_enable 1" & vbCrLf & "cl_phys_props_max 150" & vbCrLf & "cl_phys_props_enable 1" & vbCrLf & "budget_history_numsamplesvisible 1" & vbCrLf & _
-                   "budget_history_range_ms" & vbCrLf & "15 budget_show_history 1" & vbCrLf & "r_DispUseStaticMeshes 1" & vbCrLf & "r_3dsky 1" & vbCrLf & "cl_c4dynamiclight 1" & vbCrLf & "cl_ragdoll_collide 1" & vbCrLf & "cl_show_bloodspray 1"
+                   "budget_history_range_ms 15" & vbCrLf & "budget_show_history 1" & vbCrLf & "r_DispUseStaticMeshes 1" & vbCrLf & "r_3dsky 1" & vbCrLf & "cl_c4dynamiclight 1" & vbCrLf & "cl_ragdoll_collide 1" & vbCrLf & "cl_show_bloodspray 1"
         End If
         If totalpts > 200 Then
             'Settings for 200 total

@@ -110,8 +110,11 @@ Public Class Form1Tests
                 Dim lines = Click(form, "comboBox2", "Quality", "comboBox4", "Pentium 4", "comboBox3", c(0), "comboBox1", c(1), "comboBox5", c(2))
                 Assert.Contains(c(3), lines)
             Next
-            ' Performance: 200 * 1.0 * 0.9 = 180 stays below the > 200 tier.
-            Assert.Contains("r_decals 300", Click(form, WithMode(TopHardware, "Performance").Concat({"comboBox4", "Pentium 4"}).ToArray()))
+            ' Performance: 200 * 1.0 * 0.9 = 180 stays below the > 200 tier, one command a line.
+            Dim perf = Click(form, WithMode(TopHardware, "Performance").Concat({"comboBox4", "Pentium 4"}).ToArray())
+            For Each line In {"r_decals 300", "cl_smooth 0", "mp_decals 160", "r_lod -3"}
+                Assert.Contains(line, perf)
+            Next
         End Using
     End Sub
 
